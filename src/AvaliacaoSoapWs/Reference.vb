@@ -181,6 +181,19 @@ Namespace AvaliacaoSoapWs
         End Property
     End Class
     
+    ''' <summary>
+    ''' Carried in avaliacaoED.provaKgid168ED. It declares no elements of its own, so only the
+    ''' appKgidED elements are written and read.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8679"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://ppe.soap.prv.teltalix.com/")>  _
+    Partial Public Class kgid168DED
+        Inherits appKgidED
+    End Class
+    
     <System.Xml.Serialization.XmlIncludeAttribute(GetType(kgid205DED)),  _
      System.Xml.Serialization.XmlIncludeAttribute(GetType(kgid161DED)),  _
      System.Xml.Serialization.XmlIncludeAttribute(GetType(kgid251DED)),  _
@@ -858,6 +871,221 @@ Namespace AvaliacaoSoapWs
                 Me.RaisePropertyChanged("txtDescrObs")
             End Set
         End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="trataProcessamentoOcorrencia", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class trataProcessamentoOcorrencia
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public avaliacaoED As avaliacaoED
+        
+        <System.Xml.Serialization.XmlElementAttribute("lista", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=1)>  _
+        Public lista() As avaliacaoED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal avaliacaoED As avaliacaoED, ByVal lista() As avaliacaoED)
+            MyBase.New
+            Me.avaliacaoED = avaliacaoED
+            Me.lista = lista
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="trataProcessamentoOcorrenciaResponse", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class trataProcessamentoOcorrenciaResponse
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="quantidadeOcorrencias", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class quantidadeOcorrencias
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public avaliacaoED As avaliacaoED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal avaliacaoED As avaliacaoED)
+            MyBase.New
+            Me.avaliacaoED = avaliacaoED
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="quantidadeOcorrenciasResponse", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class quantidadeOcorrenciasResponse
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public [return] As Long
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal [return] As Long)
+            MyBase.New
+            Me.[return] = [return]
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cancelaTodasOcorrencias", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class cancelaTodasOcorrencias
+        
+        <System.Xml.Serialization.XmlElementAttribute("lista", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public lista() As avaliacaoED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal lista() As avaliacaoED)
+            MyBase.New
+            Me.lista = lista
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cancelaTodasOcorrenciasResponse", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class cancelaTodasOcorrenciasResponse
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaDetalhe", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class listaDetalhe
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public avaliacaoED As avaliacaoED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal avaliacaoED As avaliacaoED)
+            MyBase.New
+            Me.avaliacaoED = avaliacaoED
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaDetalheResponse", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class listaDetalheResponse
+        
+        <System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public [return]() As avaliacaoED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal [return]() As avaliacaoED)
+            MyBase.New
+            Me.[return] = [return]
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaHistoricoPorAvaliacao", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class listaHistoricoPorAvaliacao
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public historicoED As historicoED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal historicoED As historicoED)
+            MyBase.New
+            Me.historicoED = historicoED
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaHistoricoPorAvaliacaoResponse", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class listaHistoricoPorAvaliacaoResponse
+        
+        <System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public [return]() As historicoED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal [return]() As historicoED)
+            MyBase.New
+            Me.[return] = [return]
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public avaliacaoED As avaliacaoED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal avaliacaoED As avaliacaoED)
+            MyBase.New
+            Me.avaliacaoED = avaliacaoED
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaAvaliacaoPorTpSitProcessoEIntervaloDtCorteResponse", WrapperNamespace:="http://ppe.soap.prv.teltalix.com/", IsWrapped:=true)>  _
+    Partial Public Class listaAvaliacaoPorTpSitProcessoEIntervaloDtCorteResponse
+        
+        <System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", Order:=0)>  _
+        Public [return]() As avaliacaoED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal [return]() As avaliacaoED)
+            MyBase.New
+            Me.[return] = [return]
+        End Sub
     End Class
     
 End Namespace

@@ -253,6 +253,149 @@ Namespace EquipamentoSoapWs
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
         End Sub
     End Class
+    
+    ''' <summary>
+    ''' Equipment record sent by consulta, cadastra and desativa. Its elements, Order 0 to 6, follow
+    ''' the appED elements. nroIntEquipto and tipoEquip are sent only while their Specified flags
+    ''' are True.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8679"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/")>  _
+    Public Class equipamentoED
+        Inherits appED
+        
+        Private cfcField As String
+        
+        Private descricaoField As String
+        
+        Private imeiField As String
+        
+        Private modeloField As String
+        
+        Private nroIntEquiptoField As Integer
+        
+        Private nroIntEquiptoFieldSpecified As Boolean
+        
+        Private tipoEquipField As Integer
+        
+        Private tipoEquipFieldSpecified As Boolean
+        
+        Private urlFilmagemField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property cfc() As String
+            Get
+                Return Me.cfcField
+            End Get
+            Set
+                Me.cfcField = value
+                Me.RaisePropertyChanged("cfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property descricao() As String
+            Get
+                Return Me.descricaoField
+            End Get
+            Set
+                Me.descricaoField = value
+                Me.RaisePropertyChanged("descricao")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property imei() As String
+            Get
+                Return Me.imeiField
+            End Get
+            Set
+                Me.imeiField = value
+                Me.RaisePropertyChanged("imei")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property modelo() As String
+            Get
+                Return Me.modeloField
+            End Get
+            Set
+                Me.modeloField = value
+                Me.RaisePropertyChanged("modelo")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property nroIntEquipto() As Integer
+            Get
+                Return Me.nroIntEquiptoField
+            End Get
+            Set
+                Me.nroIntEquiptoField = value
+                Me.RaisePropertyChanged("nroIntEquipto")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroIntEquiptoSpecified() As Boolean
+            Get
+                Return Me.nroIntEquiptoFieldSpecified
+            End Get
+            Set
+                Me.nroIntEquiptoFieldSpecified = value
+                Me.RaisePropertyChanged("nroIntEquiptoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property tipoEquip() As Integer
+            Get
+                Return Me.tipoEquipField
+            End Get
+            Set
+                Me.tipoEquipField = value
+                Me.RaisePropertyChanged("tipoEquip")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tipoEquipSpecified() As Boolean
+            Get
+                Return Me.tipoEquipFieldSpecified
+            End Get
+            Set
+                Me.tipoEquipFieldSpecified = value
+                Me.RaisePropertyChanged("tipoEquipSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property urlFilmagem() As String
+            Get
+                Return Me.urlFilmagemField
+            End Get
+            Set
+                Me.urlFilmagemField = value
+                Me.RaisePropertyChanged("urlFilmagem")
+            End Set
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Named by the XmlInclude on appED. It adds no elements of its own.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8679"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/")>  _
+    Public MustInherit Class appSoeED
+        Inherits appED
+    End Class
 
     ''' <summary>
     ''' Paging and sorting block carried inside every record. inicio and tamanho are plain Integers

@@ -44,3 +44,16 @@ Namespace My
         End Property
     End Class
 End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        Friend ReadOnly Property Settings() As Global.ALTAFEN.My.MySettings
+            Get
+                Return Global.ALTAFEN.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
