@@ -54,7 +54,7 @@ Public Class FrmNorma
 
                 ' A Nothing reply means no record has that id.
                 If mNormaED Is Nothing Then
-                    Throw New System.Exception("Falta não encontrada.")
+                    Throw New System.Exception("Norma não encontrada.")
                 End If
 
                 txtNorma.Text = mNormaED.txtNorma

@@ -242,7 +242,7 @@ Namespace PRInfraStr.Controls.Listas
 
         Public Sub SelecionarLinha(ByVal iLinha As Integer)
             If iLinha < 0 OrElse iLinha >= grade.Rows.Count Then Return
-            Dim oColuna As DataGridViewColumn = grade.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+            Dim oColuna As DataGridViewColumn = grade.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(c) c.Visible)
             If oColuna IsNot Nothing Then grade.CurrentCell = grade.Rows(iLinha).Cells(oColuna.Index)
             grade.Rows(iLinha).Selected = True
         End Sub

@@ -76,7 +76,7 @@ Namespace PRInfraStr.MDI.GDD
 
         Public Sub New(ByVal sSistema As String, ByVal iVersao As Integer, ByVal bCache As Boolean)
             mSistema = sSistema
-            Dim sArquivo As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ManutBD).Assembly.Location), "dominios.txt")
+            Dim sArquivo As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "dominios.txt")
             For Each sLinha As String In IO.File.ReadAllLines(sArquivo)
                 Dim partes() As String = sLinha.Split("|"c)
                 If partes.Length < 3 Then Continue For

@@ -11,7 +11,7 @@ Namespace PRInfraStr.Servidor
         ''' holds, followed by the service's name (the client type's name without "Client").
         ''' </summary>
         Public Function CreateObjWebService(ByVal tipoCliente As Type, ByVal sSistema As String) As Object
-            Dim sUrl As String = System.Configuration.ConfigurationManager.AppSettings(sSistema)
+            Dim sUrl As String = Configuracao(sSistema)
             If String.IsNullOrEmpty(sUrl) Then Throw New Exception("Endereço do sistema """ & sSistema & """ não configurado.")
             Dim binding As New BasicHttpBinding With {.MaxReceivedMessageSize = 16777216}
             Dim endereco As New EndpointAddress(sUrl & tipoCliente.Name.Replace("Client", ""))
@@ -19,7 +19,14 @@ Namespace PRInfraStr.Servidor
         End Function
 
         Public Function getMTM() As MTM
-            Return New MTM With {.TeltalixLogado = CBool(System.Configuration.ConfigurationManager.AppSettings("TeltalixLogado"))}
+            Return New MTM With {.TeltalixLogado = CBool(Configuracao("TeltalixLogado"))}
+        End Function
+
+        ' Read from the configuration file at each call, so that a changed setting holds at once.
+        Private Function Configuracao(ByVal sChave As String) As String
+            Dim mapa As New System.Configuration.ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
+            Dim oElemento = System.Configuration.ConfigurationManager.OpenMappedExeConfiguration(mapa, System.Configuration.ConfigurationUserLevel.None).AppSettings.Settings(sChave)
+            Return If(oElemento Is Nothing, Nothing, oElemento.Value)
         End Function
 
     End Module

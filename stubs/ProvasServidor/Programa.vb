@@ -115,6 +115,8 @@ Public Module Programa
                                       New XElement(Soap + "Body", resposta))
         Dim bytes = Codifica(documento)
         contexto.Response.StatusCode = status
+        ' One request a connection: Mono's listener can leave a kept-alive client waiting.
+        contexto.Response.KeepAlive = False
         contexto.Response.ContentType = "text/xml; charset=utf-8"
         contexto.Response.ContentLength64 = bytes.Length
         contexto.Response.OutputStream.Write(bytes, 0, bytes.Length)

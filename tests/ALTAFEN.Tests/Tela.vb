@@ -1,27 +1,39 @@
 Imports System.Configuration
 Imports System.Reflection
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
-''' Base of the tests: each test gets its own service stand-in on a free loopback port, pointed
-''' at through the settings, and runs its steps on a UI thread of its own. Dialogs are answered
-''' by steps queued with Quando/Responde, which a timer applies as the dialogs open.
+''' Base of the tests: the service stand-in runs on a free loopback port, pointed at through
+''' the settings, and each test runs its steps on the UI thread. Dialogs are answered by steps queued with Quando/Responde, which a timer
+''' applies as the dialogs open.
 ''' </summary>
 Public MustInherit Class Tela
-    Implements IDisposable
-
-    Private ReadOnly mServidor As Process
     Private ReadOnly mPassos As New Queue(Of Tuple(Of Func(Of Form, Boolean), Action(Of Form)))
     Private ReadOnly mTratados As New HashSet(Of Form)
     Protected ReadOnly Mensagens As New List(Of String)
+    Private ReadOnly Inesperadas As New List(Of String)
+    Private mErroPasso As Exception
 
     Protected Sub New()
+        Dim iniciado As Process = Servidor
+    End Sub
+
+    ' One service stand-in serves the whole run (its records are shared, so each test works on
+    ' records that no other test changes); it is ended with the run.
+    Private Shared ReadOnly Servidor As Process = IniciaServidor()
+
+    Private Shared Function IniciaServidor() As Process
         Dim porta As Integer = PortaLivre()
-        mServidor = Process.Start(New ProcessStartInfo("mono", "ProvasServidor.exe " & porta) With {.UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
-        mServidor.StandardOutput.ReadLine()
+        Dim processo As Process = Process.Start(New ProcessStartInfo("mono", "ProvasServidor.exe " & porta) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
+        processo.StandardOutput.ReadLine()
+        processo.BeginErrorReadLine()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() processo.Kill()
         Configura("provas", "http://127.0.0.1:" & porta & "/provas/")
         Configura("sca", "http://127.0.0.1:" & porta & "/sca/")
         Configura("TeltalixLogado", "False")
-    End Sub
+        Return processo
+    End Function
 
     Private Shared Function PortaLivre() As Integer
         Dim ouvinte As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -36,13 +48,32 @@ Public MustInherit Class Tela
         cfg.AppSettings.Settings.Remove(chave)
         cfg.AppSettings.Settings.Add(chave, valor)
         cfg.Save()
-        ConfigurationManager.RefreshSection("appSettings")
     End Sub
 
-    ''' <summary>Runs the steps on a UI thread, then waits for every queued dialog step.</summary>
+    ' One UI thread with its message loop serves every test, as one program would.
+    Private Shared ReadOnly Despachante As Control = IniciaFioDaTela()
+
+    Private Shared Function IniciaFioDaTela() As Control
+        Dim pronto As New Threading.ManualResetEvent(False)
+        Dim controle As Control = Nothing
+        Dim fio As New Threading.Thread(
+            Sub()
+                controle = New Control
+                controle.CreateControl()
+                pronto.Set()
+                Application.Run()
+            End Sub) With {.IsBackground = True}
+        fio.SetApartmentState(Threading.ApartmentState.STA)
+        fio.Start()
+        pronto.WaitOne()
+        Return controle
+    End Function
+
+    ''' <summary>Runs the steps on the UI thread, then waits for every queued dialog step.</summary>
     Protected Sub Executa(ByVal acao As Action)
         Dim erro As Exception = Nothing
-        Dim fio As New Threading.Thread(
+        Dim feito As New Threading.ManualResetEvent(False)
+        Despachante.BeginInvoke(New MethodInvoker(
             Sub()
                 Dim relogio As New Timer With {.Interval = 50}
                 AddHandler relogio.Tick, AddressOf Tique
@@ -57,19 +88,20 @@ Public MustInherit Class Tela
                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                         f.Dispose()
                     Next
+                    feito.Set()
                 End Try
-            End Sub)
-        fio.SetApartmentState(Threading.ApartmentState.STA)
-        fio.Start()
-        If Not fio.Join(120000) Then Throw New TimeoutException("a tela não terminou")
-        If erro IsNot Nothing Then Throw New Exception(erro.ToString(), erro)
+            End Sub))
+        If Not feito.WaitOne(60000) Then Throw New TimeoutException("a tela não terminou")
+        If mErroPasso IsNot Nothing Then erro = mErroPasso
+        If erro IsNot Nothing Then Throw New Exception(erro.ToString() & String.Join(" | ", Inesperadas), erro)
+        Assert.Empty(Inesperadas)
     End Sub
 
     ''' <summary>Pumps messages until the condition holds.</summary>
     Protected Shared Sub Aguarda(ByVal condicao As Func(Of Boolean), ByVal oQue As String)
-        Dim limite As Date = Now.AddSeconds(30)
+        Dim limite As Date = Now.AddSeconds(15)
         Do Until condicao()
-            If Now > limite Then Throw New TimeoutException("esperando " & oQue)
+            If Now > limite Then Throw New TimeoutException("esperando " & oQue & " [" & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & "/" & f.Visible)) & "]")
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
@@ -85,21 +117,61 @@ Public MustInherit Class Tela
         mPassos.Enqueue(Tuple.Create(Of Func(Of Form, Boolean), Action(Of Form))(
             Function(f) f.GetType().Name = "MessageBoxForm",
             Sub(f)
-                Mensagens.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                Mensagens.Add(TextoMensagem(f))
                 f.DialogResult = resposta
             End Sub))
     End Sub
 
+    ' Applies the next step to the form it waits for; a message box that no step waits for is
+    ' closed and kept in Inesperadas, so that the test fails with its text.
     Private Sub Tique(ByVal sender As Object, ByVal e As EventArgs)
-        If mPassos.Count = 0 Then Return
         For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
-            If f.Visible AndAlso Not mTratados.Contains(f) AndAlso mPassos.Peek().Item1.Invoke(f) Then
+            If Not f.Visible OrElse mTratados.Contains(f) Then Continue For
+            If mPassos.Count > 0 AndAlso mPassos.Peek().Item1.Invoke(f) Then
                 mTratados.Add(f)
-                mPassos.Dequeue().Item2.Invoke(f)
+                Dim passo As Action(Of Form) = mPassos.Dequeue().Item2
+                ' Run from the message queue, so that the timer goes on while the step waits on a dialog.
+                f.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        Try
+                            passo(f)
+                        Catch ex As Exception
+                            mErroPasso = If(mErroPasso, ex)
+                            f.Close()
+                        End Try
+                    End Sub))
+                Return
+            ElseIf f.GetType().Name = "MessageBoxForm" Then
+                mTratados.Add(f)
+                Inesperadas.Add(TextoMensagem(f))
+                f.DialogResult = DialogResult.Cancel
                 Return
             End If
         Next
     End Sub
+
+    Private Shared Function TextoMensagem(ByVal f As Form) As String
+        Return CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+    End Function
+
+    ''' <summary>Opens the main window, clicks its menu item and gives the form of type T it opened.</summary>
+    Protected Shared Function AbreDoMenu(Of T As Form)(ByVal item As String) As T
+        Dim principal As New ALTAFEN.FrmPrincipal
+        principal.Show()
+        Application.DoEvents()
+        principal.MainMenuStrip.Items(item).PerformClick()
+        Aguarda(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible), GetType(T).Name)
+        Return Application.OpenForms.OfType(Of T).Last()
+    End Function
+
+    Protected Shared Sub Clica(ByVal pai As Control, ByVal nome As String)
+        Controle(Of Button)(pai, nome).PerformClick()
+    End Sub
+
+    ''' <summary>The text of a cell of the list's grid.</summary>
+    Protected Shared Function Celula(ByVal lista As PRInfraStr.Controls.Listas.prDataGrid, ByVal linha As Integer, ByVal coluna As String) As String
+        Return CStr(Grade(lista).Rows(linha).Cells(coluna).Value)
+    End Function
 
     ''' <summary>The control named so among the form's (or control's) descendants.</summary>
     Protected Shared Function Controle(Of T As Control)(ByVal pai As Control, ByVal nome As String) As T
@@ -111,7 +183,4 @@ Public MustInherit Class Tela
         Return lista.Controls.OfType(Of DataGridView)().First()
     End Function
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If Not mServidor.HasExited Then mServidor.Kill()
-    End Sub
 End Class
