@@ -199,7 +199,7 @@ Namespace PRInfraStr.Controls.Listas
 
         Public ReadOnly Property ItemEDSelecionado As Object
             Get
-                Return If(LinhaSelecionada < 0, Nothing, mItens(LinhaSelecionada))
+                Return If(LinhaSelecionada < 0 OrElse LinhaSelecionada >= mItens.Count, Nothing, mItens(LinhaSelecionada))
             End Get
         End Property
 
@@ -235,8 +235,8 @@ Namespace PRInfraStr.Controls.Listas
         End Sub
 
         Public Sub ListClear()
-            mItens.Clear()
             grade.Rows.Clear()
+            mItens.Clear()
             AtualizaStatus()
         End Sub
 

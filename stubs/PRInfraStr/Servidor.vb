@@ -13,6 +13,8 @@ Namespace PRInfraStr.Servidor
         Public Function CreateObjWebService(ByVal tipoCliente As Type, ByVal sSistema As String) As Object
             Dim sUrl As String = Configuracao(sSistema)
             If String.IsNullOrEmpty(sUrl) Then Throw New Exception("Endereço do sistema """ & sSistema & """ não configurado.")
+            System.Net.ServicePointManager.Expect100Continue = False
+            System.Net.ServicePointManager.DefaultConnectionLimit = 1000
             Dim binding As New BasicHttpBinding With {.MaxReceivedMessageSize = 16777216}
             Dim endereco As New EndpointAddress(sUrl & tipoCliente.Name.Replace("Client", ""))
             Return Activator.CreateInstance(tipoCliente, binding, endereco)

@@ -58,6 +58,7 @@ Public MustInherit Class Tela
         Dim controle As Control = Nothing
         Dim fio As New Threading.Thread(
             Sub()
+                WindowsFormsSynchronizationContext.AutoInstall = False
                 controle = New Control
                 controle.CreateControl()
                 pronto.Set()
@@ -75,6 +76,7 @@ Public MustInherit Class Tela
         Dim feito As New Threading.ManualResetEvent(False)
         Despachante.BeginInvoke(New MethodInvoker(
             Sub()
+                Atual = Me
                 Dim relogio As New Timer With {.Interval = 50}
                 AddHandler relogio.Tick, AddressOf Tique
                 relogio.Start()
@@ -84,7 +86,7 @@ Public MustInherit Class Tela
                 Catch ex As Exception
                     erro = ex
                 Finally
-                    relogio.Stop()
+                    relogio.Dispose()
                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                         f.Dispose()
                     Next
@@ -124,7 +126,10 @@ Public MustInherit Class Tela
 
     ' Applies the next step to the form it waits for; a message box that no step waits for is
     ' closed and kept in Inesperadas, so that the test fails with its text.
+    Private Shared Atual As Tela
+
     Private Sub Tique(ByVal sender As Object, ByVal e As EventArgs)
+        If Atual IsNot Me Then Return
         For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
             If Not f.Visible OrElse mTratados.Contains(f) Then Continue For
             If mPassos.Count > 0 AndAlso mPassos.Peek().Item1.Invoke(f) Then
