@@ -114,6 +114,11 @@ Public MustInherit Class Tela
         mPassos.Enqueue(Tuple.Create(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) TypeOf f Is T, Sub(f) passo(CType(f, T))))
     End Sub
 
+    ''' <summary>Queues a step for the next window with that title.</summary>
+    Protected Sub QuandoTitulo(ByVal titulo As String, ByVal passo As Action(Of Form))
+        mPassos.Enqueue(Tuple.Create(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) f.Text = titulo, passo))
+    End Sub
+
     ''' <summary>Queues the answer to the next message box; its text goes to Mensagens.</summary>
     Protected Sub Responde(Optional ByVal resposta As DialogResult = DialogResult.OK)
         mPassos.Enqueue(Tuple.Create(Of Func(Of Form, Boolean), Action(Of Form))(
