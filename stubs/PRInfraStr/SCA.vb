@@ -12,7 +12,7 @@ Namespace PRInfraStr.Util.Forms.SCA
     Public MustInherit Class FrmLocalizarEquipto
         Inherits Form
 
-        Private Const TIPOS As String = "1=Tablet|2=Câmera"
+        Friend Const TIPOS As String = "1=Tablet|2=Câmera"
 
         Protected Friend WithEvents dtgEquiptos As New PRInfraStr.Controls.Listas.prDataGrid With {.Dock = DockStyle.Fill, .Name = "dtgEquiptos", .BarraCriteriosAtiva = True, .BarraCriteriosAltura = 60, .BotaoExcluirVisible = False, .BotaoRodapeVisible = False}
         Protected Friend WithEvents chkInativos As New CheckBox With {.Text = "Inativos", .Name = "chkInativos", .Location = New Point(420, 32)}
@@ -121,8 +121,9 @@ Namespace PRInfraStr.Util.Forms.SCA
             tabControlEquipto.Controls.Add(tabSCA)
             Controls.Add(tabControlEquipto)
             Controls.Add(prOk)
-            cmbTipoEquip.AddItem("Tablet|1", -1)
-            cmbTipoEquip.AddItem("Câmera|2", -1)
+            For Each sTipo As String In FrmLocalizarEquipto.TIPOS.Split("|"c)
+                cmbTipoEquip.AddItem(sTipo.Split("="c)(1) & "|" & sTipo.Split("="c)(0), -1)
+            Next
 
             moTipoTela = eTipoTela
             mScaRN = PRInfraStr.Servidor.FunServ.CreateObjWebService(GetType(ScaEquiptoSoapClient), "sca")
