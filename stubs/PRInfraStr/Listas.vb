@@ -360,8 +360,11 @@ Namespace PRInfraStr.Controls.Listas
             RaiseEvent BotaoMaisClick(Me, e)
         End Sub
 
+        ' Fechar closes the form that holds the list, unless a handler has closed it already.
         Private Sub btnFechar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFechar.Click
+            Dim oForm As Form = FindForm()
             RaiseEvent BotaoFecharClick(Me, New BotaoFecharClickEventArgs)
+            If oForm IsNot Nothing AndAlso Not oForm.IsDisposed Then oForm.Close()
         End Sub
 
         Private Sub btnAjuda_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAjuda.Click

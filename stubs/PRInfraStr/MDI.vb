@@ -48,11 +48,6 @@ Namespace PRInfraStr.MDI.GDD
 
     ''' <summary>The system's database, opened by ManutBD.AbrePRBanco.</summary>
     Public Class PRDataBase
-        Public ReadOnly Property Sistema As String
-
-        Public Sub New(ByVal sSistema As String)
-            Sistema = sSistema
-        End Sub
     End Class
 
     ''' <summary>
@@ -71,11 +66,9 @@ Namespace PRInfraStr.MDI.GDD
             Crescente
         End Enum
 
-        Private ReadOnly mSistema As String
         Private ReadOnly mDominios As New Dictionary(Of String, List(Of KeyValuePair(Of String, String)))(StringComparer.OrdinalIgnoreCase)
 
         Public Sub New(ByVal sSistema As String, ByVal iVersao As Integer, ByVal bCache As Boolean)
-            mSistema = sSistema
             Dim sArquivo As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "dominios.txt")
             For Each sLinha As String In IO.File.ReadAllLines(sArquivo)
                 Dim partes() As String = sLinha.Split("|"c)
@@ -86,7 +79,7 @@ Namespace PRInfraStr.MDI.GDD
         End Sub
 
         Public Function AbrePRBanco() As PRDataBase
-            Return New PRDataBase(mSistema)
+            Return New PRDataBase
         End Function
 
         ''' <summary>The description of a code of the domain; "" when the code isn't there.</summary>

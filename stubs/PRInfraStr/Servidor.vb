@@ -44,14 +44,7 @@ Namespace PRInfraStr.Servidor.Permissoes
 
     ''' <summary>A transaction of a system; this stand-in of the sign-in service grants every one.</summary>
     Public Class Transacao
-        Public ReadOnly Property Sistema As String
-        Public ReadOnly Property Codigo As String
-        Public ReadOnly Property Operacao As String
-
         Public Sub New(ByVal sSistema As String, ByVal sTransacao As String, ByVal sOperacao As String)
-            Sistema = sSistema
-            Codigo = sTransacao
-            Operacao = sOperacao
         End Sub
 
         Public ReadOnly Property Permitida As Boolean

@@ -35,8 +35,6 @@ Public Module Operacoes
         Select Case op
             Case "lista"
                 Return t.Registros.Select(AddressOf t.Retorno).ToList()
-            Case "conta"
-                Return Um(New XElement("return", t.Registros.Count))
             Case "consulta", "consultaSimples"
                 Return Achado(t, t.Busca(Valor(ed, t.Chave)))
             Case "inclui"
@@ -46,13 +44,6 @@ Public Module Operacoes
                 Return Nada()
             Case "exclui"
                 Define(t.BuscaExigida(Valor(Exige(ed, t.Nome), t.Chave)), "tpSituacao", 9)
-                Return Nada()
-            Case "excluiLista"
-                ' Every item is found before any is changed, so a bad key changes nothing.
-                Dim alvos = Filhos(pedido, "lista").Select(Function(x) t.BuscaExigida(Valor(x, t.Chave))).ToList()
-                For Each a In alvos
-                    Define(a, "tpSituacao", 9)
-                Next
                 Return Nada()
         End Select
         Return Nothing
@@ -78,9 +69,6 @@ Public Module Operacoes
             Case "listaDetalhe"
                 Dim inscricao = Valor(Filho(pedido, "avaliacaoED"), "nroIntInscricao")
                 Return DaInscricao(exames, inscricao).Select(AddressOf exames.Retorno).ToList()
-            Case "quantidadeOcorrencias"
-                Dim inscricao = Valor(pedido.Elements().FirstOrDefault(), "nroIntInscricao")
-                Return Um(New XElement("return", DaInscricao(exames, inscricao).Count()))
             Case "listaHistoricoPorAvaliacao"
                 Dim exame = Valor(Filho(Filho(pedido, "historicoED"), "avaliacaoED"), "nroIntAvaliacao")
                 Return historico.Registros _

@@ -19,6 +19,15 @@ Public Class NormasTestes
     End Sub
 
     <Fact>
+    Public Sub FecharDaListaFechaAJanela()
+        Executa(
+            Sub()
+                Clica(AbreDoMenu(Of ALTAFEN.FrmNormaLista)("mnuNormas").dtgLista, "btnFechar")
+                Assert.False(Application.OpenForms.OfType(Of ALTAFEN.FrmNormaLista).Any())
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ComLoginAListaMostraONumeroInterno()
         Configura("TeltalixLogado", "True")
         Try

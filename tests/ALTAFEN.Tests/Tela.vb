@@ -4,36 +4,28 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Base of the tests: the service stand-in runs on a free loopback port, pointed at through
-''' the settings, and each test runs its steps on the UI thread. Dialogs are answered by steps queued with Quando/Responde, which a timer
-''' applies as the dialogs open.
+''' The service stand-in of the whole run, on a free loopback port pointed at through the settings
+''' (its records are shared, so each test works on records that no other test changes); ended
+''' with the run.
 ''' </summary>
-Public MustInherit Class Tela
-    Private ReadOnly mPassos As New Queue(Of Tuple(Of Func(Of Form, Boolean), Action(Of Form)))
-    Private ReadOnly mTratados As New HashSet(Of Form)
-    Protected ReadOnly Mensagens As New List(Of String)
-    Private ReadOnly Inesperadas As New List(Of String)
-    Private mErroPasso As Exception
+Public Class ServidorDeTestes
+    Implements IDisposable
+    Private ReadOnly Processo As Process
 
-    Protected Sub New()
-        Dim iniciado As Process = Servidor
+    Public Sub New()
+        Dim porta As Integer = PortaLivre()
+        Processo = Process.Start(New ProcessStartInfo("mono", "ProvasServidor.exe " & porta) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
+        Processo.StandardOutput.ReadLine()
+        Processo.BeginErrorReadLine()
+        Tela.Configura("provas", "http://127.0.0.1:" & porta & "/provas/")
+        Tela.Configura("sca", "http://127.0.0.1:" & porta & "/sca/")
+        Tela.Configura("TeltalixLogado", "False")
     End Sub
 
-    ' One service stand-in serves the whole run (its records are shared, so each test works on
-    ' records that no other test changes); it is ended with the run.
-    Private Shared ReadOnly Servidor As Process = IniciaServidor()
-
-    Private Shared Function IniciaServidor() As Process
-        Dim porta As Integer = PortaLivre()
-        Dim processo As Process = Process.Start(New ProcessStartInfo("mono", "ProvasServidor.exe " & porta) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
-        processo.StandardOutput.ReadLine()
-        processo.BeginErrorReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() processo.Kill()
-        Configura("provas", "http://127.0.0.1:" & porta & "/provas/")
-        Configura("sca", "http://127.0.0.1:" & porta & "/sca/")
-        Configura("TeltalixLogado", "False")
-        Return processo
-    End Function
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Processo.Kill()
+        Processo.WaitForExit()
+    End Sub
 
     Private Shared Function PortaLivre() As Integer
         Dim ouvinte As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -41,8 +33,26 @@ Public MustInherit Class Tela
         PortaLivre = CType(ouvinte.LocalEndpoint, Net.IPEndPoint).Port
         ouvinte.Stop()
     End Function
+End Class
 
-    Protected Shared Sub Configura(ByVal chave As String, ByVal valor As String)
+<CollectionDefinition("Telas")>
+Public Class Telas
+    Implements ICollectionFixture(Of ServidorDeTestes)
+End Class
+
+''' <summary>
+''' Base of the tests: each test runs its steps on the UI thread. Dialogs are answered by steps
+''' queued with Quando/Responde, which a timer applies as the dialogs open.
+''' </summary>
+<Collection("Telas")>
+Public MustInherit Class Tela
+    Private ReadOnly mPassos As New Queue(Of Tuple(Of Func(Of Form, Boolean), Action(Of Form)))
+    Private ReadOnly mTratados As New HashSet(Of Form)
+    Protected ReadOnly Mensagens As New List(Of String)
+    Private ReadOnly Inesperadas As New List(Of String)
+    Private mErroPasso As Exception
+
+    Friend Shared Sub Configura(ByVal chave As String, ByVal valor As String)
         Dim mapa As New ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
         Dim cfg As Configuration = ConfigurationManager.OpenMappedExeConfiguration(mapa, ConfigurationUserLevel.None)
         cfg.AppSettings.Settings.Remove(chave)
@@ -58,7 +68,8 @@ Public MustInherit Class Tela
         Dim controle As Control = Nothing
         Dim fio As New Threading.Thread(
             Sub()
-                WindowsFormsSynchronizationContext.AutoInstall = False
+                ' The program's start comes first, with its settings for the UI thread.
+                Dim programa As New ALTAFEN.My.MyApplication
                 controle = New Control
                 controle.CreateControl()
                 pronto.Set()
