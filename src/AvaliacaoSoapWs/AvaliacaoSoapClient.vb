@@ -9,30 +9,14 @@ Namespace AvaliacaoSoapWs
     
     ''' <summary>
     ''' Client for the AvaliacaoSoap contract, built like NormaSoapClient: a hidden interface member
-    ''' per operation that passes the request wrapper to the channel, and a public method that builds
-    ''' the wrapper and returns the response's "return" part.
+    ''' per operation that passes the request wrapper to the channel and, for each operation the
+    ''' forms call, a public method that builds the wrapper and returns the response's "return" part.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class AvaliacaoSoapClient
         Inherits System.ServiceModel.ClientBase(Of ALTAFEN.AvaliacaoSoapWs.AvaliacaoSoap)
         Implements ALTAFEN.AvaliacaoSoapWs.AvaliacaoSoap
-        
-        Public Sub New()
-            MyBase.New
-        End Sub
-        
-        Public Sub New(ByVal endpointConfigurationName As String)
-            MyBase.New(endpointConfigurationName)
-        End Sub
-        
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
         
         Public Sub New(ByVal binding As System.ServiceModel.Channels.Binding, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
             MyBase.New(binding, remoteAddress)
@@ -53,13 +37,6 @@ Namespace AvaliacaoSoapWs
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Public Function AvaliacaoSoapWs_AvaliacaoSoap_quantidadeOcorrencias(ByVal request As ALTAFEN.AvaliacaoSoapWs.quantidadeOcorrencias) As ALTAFEN.AvaliacaoSoapWs.quantidadeOcorrenciasResponse Implements ALTAFEN.AvaliacaoSoapWs.AvaliacaoSoap.quantidadeOcorrencias
             Return MyBase.Channel.quantidadeOcorrencias(request)
-        End Function
-        
-        Public Function quantidadeOcorrencias(ByVal avaliacaoED As ALTAFEN.AvaliacaoSoapWs.avaliacaoED) As Long
-            Dim inValue As ALTAFEN.AvaliacaoSoapWs.quantidadeOcorrencias = New ALTAFEN.AvaliacaoSoapWs.quantidadeOcorrencias()
-            inValue.avaliacaoED = avaliacaoED
-            Dim retVal As ALTAFEN.AvaliacaoSoapWs.quantidadeOcorrenciasResponse = CType(Me,ALTAFEN.AvaliacaoSoapWs.AvaliacaoSoap).quantidadeOcorrencias(inValue)
-            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -100,13 +77,6 @@ Namespace AvaliacaoSoapWs
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Public Function AvaliacaoSoapWs_AvaliacaoSoap_listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte(ByVal request As ALTAFEN.AvaliacaoSoapWs.listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte) As ALTAFEN.AvaliacaoSoapWs.listaAvaliacaoPorTpSitProcessoEIntervaloDtCorteResponse Implements ALTAFEN.AvaliacaoSoapWs.AvaliacaoSoap.listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte
             Return MyBase.Channel.listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte(request)
-        End Function
-        
-        Public Function listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte(ByVal avaliacaoED As ALTAFEN.AvaliacaoSoapWs.avaliacaoED) As ALTAFEN.AvaliacaoSoapWs.avaliacaoED()
-            Dim inValue As ALTAFEN.AvaliacaoSoapWs.listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte = New ALTAFEN.AvaliacaoSoapWs.listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte()
-            inValue.avaliacaoED = avaliacaoED
-            Dim retVal As ALTAFEN.AvaliacaoSoapWs.listaAvaliacaoPorTpSitProcessoEIntervaloDtCorteResponse = CType(Me,ALTAFEN.AvaliacaoSoapWs.AvaliacaoSoap).listaAvaliacaoPorTpSitProcessoEIntervaloDtCorte(inValue)
-            Return retVal.[return]
         End Function
     End Class
 End Namespace

@@ -14,6 +14,13 @@ Namespace PRInfraStr.Util.Forms.SCA
 
         Friend Const TIPOS As String = "1=Tablet|2=Câmera"
 
+        ''' <summary>Adds each equipment type of TIPOS to the combo: its name, with its code as the value.</summary>
+        Friend Shared Sub AdicionaTipos(ByVal oCombo As prCombo)
+            For Each sTipo As String In TIPOS.Split("|"c)
+                oCombo.AddItem(sTipo.Split("="c)(1) & "|" & sTipo.Split("="c)(0), -1)
+            Next
+        End Sub
+
         Protected Friend WithEvents dtgEquiptos As New PRInfraStr.Controls.Listas.prDataGrid With {.Dock = DockStyle.Fill, .Name = "dtgEquiptos", .BarraCriteriosAtiva = True, .BarraCriteriosAltura = 60, .BotaoExcluirVisible = False, .BotaoRodapeVisible = False}
         Protected Friend WithEvents chkInativos As New CheckBox With {.Text = "Inativos", .Name = "chkInativos", .Location = New Point(420, 32)}
         Protected Friend WithEvents txtIMEI As New prMask With {.LabelText = "IMEI:", .Name = "txtIMEI", .LeftControl = 60, .Location = New Point(5, 5), .Size = New Size(200, 20)}
@@ -30,9 +37,7 @@ Namespace PRInfraStr.Util.Forms.SCA
                 dtgEquiptos.Colunas.Add(New PRInfraStr.Controls.Listas.ColunaED With {.Name = oColuna(0), .DataPropertyName = oColuna(0), .HeaderText = oColuna(1), .Tabela_Dominio = If(oColuna.Length > 2, oColuna(2), "")})
             Next
             cmbTipoConsulta.AddItem("Todos|", -1)
-            For Each sTipo As String In TIPOS.Split("|"c)
-                cmbTipoConsulta.AddItem(sTipo.Split("="c)(1) & "|" & sTipo.Split("="c)(0), -1)
-            Next
+            AdicionaTipos(cmbTipoConsulta)
             cmbTipoConsulta.SelectedIndex = 0
             dtgEquiptos.Controls.AddRange(New Control() {chkInativos, txtIMEI, txtDescricao, txtCliente, cmbTipoConsulta, btnLocalizar})
             Controls.Add(dtgEquiptos)
@@ -121,9 +126,7 @@ Namespace PRInfraStr.Util.Forms.SCA
             tabControlEquipto.Controls.Add(tabSCA)
             Controls.Add(tabControlEquipto)
             Controls.Add(prOk)
-            For Each sTipo As String In FrmLocalizarEquipto.TIPOS.Split("|"c)
-                cmbTipoEquip.AddItem(sTipo.Split("="c)(1) & "|" & sTipo.Split("="c)(0), -1)
-            Next
+            FrmLocalizarEquipto.AdicionaTipos(cmbTipoEquip)
 
             moTipoTela = eTipoTela
             mScaRN = PRInfraStr.Servidor.FunServ.CreateObjWebService(GetType(ScaEquiptoSoapClient), "sca")

@@ -145,8 +145,7 @@ Public Module Armazem
 
     ''' <summary>First child whose local name is nome (case-insensitive), or Nothing.</summary>
     Public Function Filho(pai As XElement, nome As String) As XElement
-        If pai Is Nothing Then Return Nothing
-        Return pai.Elements().FirstOrDefault(Function(x) String.Equals(x.Name.LocalName, nome, StringComparison.OrdinalIgnoreCase))
+        Return Filhos(pai, nome).FirstOrDefault()
     End Function
 
     Public Function Filhos(pai As XElement, nome As String) As IEnumerable(Of XElement)

@@ -49,10 +49,7 @@ Public Class ProvasTestes
         Responde()
         Executa(
             Sub()
-                Dim principal As New ALTAFEN.FrmPrincipal
-                principal.Show()
-                Application.DoEvents()
-                principal.MainMenuStrip.Items("mnuProvasPraticasEletronicas").PerformClick()
+                ClicaMenu("mnuProvasPraticasEletronicas")
                 Assert.Equal("Nenhuma prova encontrada para a inscrição 9999.", Mensagens.Single())
             End Sub)
     End Sub

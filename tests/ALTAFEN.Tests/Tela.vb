@@ -175,12 +175,17 @@ Public MustInherit Class Tela
         Return CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
     End Function
 
-    ''' <summary>Opens the main window, clicks its menu item and gives the form of type T it opened.</summary>
-    Protected Shared Function AbreDoMenu(Of T As Form)(ByVal item As String) As T
+    ''' <summary>Opens the main window and clicks its menu item.</summary>
+    Protected Shared Sub ClicaMenu(ByVal item As String)
         Dim principal As New ALTAFEN.FrmPrincipal
         principal.Show()
         Application.DoEvents()
         principal.MainMenuStrip.Items(item).PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the main window's menu item and gives the form of type T it opened.</summary>
+    Protected Shared Function AbreDoMenu(Of T As Form)(ByVal item As String) As T
+        ClicaMenu(item)
         Aguarda(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible), GetType(T).Name)
         Return Application.OpenForms.OfType(Of T).Last()
     End Function
