@@ -398,8 +398,8 @@ Partial Public Class ProvasPraticasEletronicas
     End Sub
 
     ''' <summary>
-    ''' Closes the panel without calling the service. Grid items already marked for reprocessing
-    ''' keep their local changes.
+    ''' Closes the panel without sending anything. After the reprocess step the details are read
+    ''' again, so the row marked for reprocessing loses the status and text that were never sent.
     ''' </summary>
     Private Sub btTextoAvalCanceladaCancelar_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles btTextoAvalCanceladaCancelar.Click
         Try
@@ -410,6 +410,14 @@ Partial Public Class ProvasPraticasEletronicas
             pnLista.Visible = True
 
             Me.HabilitaBotoes(True)
+
+            If Not bCancela Then
+                Dim mAvaliacao As New AvaliacaoSoapWs.avaliacaoED
+                mAvaliacao.nroIntInscricao = dtgPPEDetalhes.ItemEDSelecionado.nroIntInscricao
+                mAvaliacao.nroIntInscricaoSpecified = True
+                mPPEDetalhesED = mPPERN.listaDetalhe(mAvaliacao)
+                MontaTela()
+            End If
 
         Catch oErro As Exception
             TrataErro(oErro)

@@ -124,6 +124,27 @@ Public Class ProvasTestes
     End Sub
 
     <Fact>
+    Public Sub DesistirDepoisDoReprocessamentoNaoDeixaAMarcaNaLinha()
+        Informa("1001")
+        Responde(DialogResult.Yes)
+        Responde(DialogResult.Yes)
+        Executa(
+            Sub()
+                Dim f = Abre()
+                Marca(f, 2)
+                f.btReprocessar.PerformClick()
+                f.txtAvalOcorrenciaProc.Text = "Equipamento corrigido"
+                f.btTextoAvalRepOK.PerformClick()
+                f.btTextoAvalCanceladaCancelar.PerformClick()
+                Marca(f, 2)
+                f.btCancela.PerformClick()
+                f.txtAvalOcorrenciaCanc.Text = "Prova em duplicidade"
+                f.btTextoAvalCanceladaOK.PerformClick()
+                Assert.Equal("99 - Cancelado Outra Solicitante", Celula(f.dtgPPEDetalhes, 2, "SituacaoProcessamento"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HistoricoDaProvaSelecionadaEmJanelaPropria()
         Informa("1001")
         Executa(
