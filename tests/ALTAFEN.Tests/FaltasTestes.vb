@@ -93,12 +93,7 @@ Public Class FaltasTestes
         Executa(
             Sub()
                 Dim lista = AbreDoMenu(Of ALTAFEN.FrmFaltaLista)("mnuFaltas").dtgFaltas
-                lista.SelecionarLinha(0)
-                Clica(lista, "mnuPRLObjExcluir")
-                Assert.Equal("Deseja excluir Falta?", Mensagens.Single())
-                Assert.Equal("Inativo", Celula(lista, 0, "tpSituacao"))
-                Assert.False(lista.getItemMenu("mnuPRLObjEditar").Enabled)
-                Assert.False(lista.getItemMenu("mnuPRLObjExcluir").Enabled)
+                ExcluiPrimeiraLinha(lista, "Deseja excluir Falta?")
             End Sub)
     End Sub
 End Class

@@ -89,12 +89,7 @@ Public Class ItensInfraestruturaTestes
         Executa(
             Sub()
                 Dim lista = AbreDoMenu(Of ALTAFEN.FrmItemInfraestruturaLista)("mnuItensInfraestrutura").dtgLista
-                lista.SelecionarLinha(0)
-                Clica(lista, "mnuPRLObjExcluir")
-                Assert.Equal("Deseja excluir Item de Infraestrutura?", Mensagens.Single())
-                Assert.Equal("Inativo", Celula(lista, 0, "tpSituacao"))
-                Assert.False(lista.getItemMenu("mnuPRLObjEditar").Enabled)
-                Assert.False(lista.getItemMenu("mnuPRLObjExcluir").Enabled)
+                ExcluiPrimeiraLinha(lista, "Deseja excluir Item de Infraestrutura?")
             End Sub)
     End Sub
 End Class

@@ -136,11 +136,7 @@ Public Class NormasTestes
                 Dim lista = AbreDoMenu(Of ALTAFEN.FrmNormaLista)("mnuNormas").dtgLista
                 lista.SelecionarLinha(0)
                 Assert.True(lista.getItemMenu("mnuPRLObjExcluir").Enabled)
-                Clica(lista, "mnuPRLObjExcluir")
-                Assert.Equal("Deseja excluir norma?", Mensagens.Single())
-                Assert.Equal("Inativo", Celula(lista, 0, "tpSituacao"))
-                Assert.False(lista.getItemMenu("mnuPRLObjEditar").Enabled)
-                Assert.False(lista.getItemMenu("mnuPRLObjExcluir").Enabled)
+                ExcluiPrimeiraLinha(lista, "Deseja excluir norma?")
                 Assert.True(lista.getItemMenu("mnuPRLObjDetalhes").Enabled)
             End Sub)
     End Sub

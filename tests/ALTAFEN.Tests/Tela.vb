@@ -190,6 +190,17 @@ Public MustInherit Class Tela
         Return Application.OpenForms.OfType(Of T).Last()
     End Function
 
+    ''' <summary>Deletes the list's first row, answering the question asked; the row stays, Inativo,
+    ''' with Editar and Excluir disabled.</summary>
+    Protected Sub ExcluiPrimeiraLinha(ByVal lista As PRInfraStr.Controls.Listas.prDataGrid, ByVal pergunta As String)
+        lista.SelecionarLinha(0)
+        Clica(lista, "mnuPRLObjExcluir")
+        Assert.Equal(pergunta, Mensagens.Single())
+        Assert.Equal("Inativo", Celula(lista, 0, "tpSituacao"))
+        Assert.False(lista.getItemMenu("mnuPRLObjEditar").Enabled)
+        Assert.False(lista.getItemMenu("mnuPRLObjExcluir").Enabled)
+    End Sub
+
     Protected Shared Sub Clica(ByVal pai As Control, ByVal nome As String)
         Controle(Of Button)(pai, nome).PerformClick()
     End Sub
