@@ -1,7 +1,6 @@
 Imports System.ServiceModel
 Imports PRInfraStr.MDI.Forms
 Imports PRInfraStr.Controls.Wizards
-Imports PRInfraStr.Controls.Bases
 Imports PRInfraStr.Util
 Imports PRInfraStr.Servidor
 Imports PRInfraStr.Controls.Gerais
@@ -80,8 +79,8 @@ Partial Public Class ProvasPraticasEletronicas
 
     Private mPPERN As AvaliacaoSoapWs.AvaliacaoSoapClient
     ''' <summary>
-    ''' This holds the details returned by the evaluation service. It is Nothing until a lookup
-    ''' fills it, so check it before indexing.
+    ''' The evaluations shown in the grid: set from the constructor argument and replaced by
+    ''' listaDetalhe after a cancel or reprocess.
     ''' </summary>
     Private mPPEDetalhesED() As AvaliacaoSoapWs.avaliacaoED
     Private moTrataBD As PRInfraStr.MDI.GDD.ManutBD
@@ -104,9 +103,8 @@ Partial Public Class ProvasPraticasEletronicas
 
             mPPERN = CreateObjWebService(GetType(ALTAFEN.AvaliacaoSoapWs.AvaliacaoSoapClient), "provas")
             mPPEDetalhesED = PPEDetalhesED
-            ' Shrinks the form by both panel heights so it opens showing only the list; the cancel
-            ' and reprocess panels later take the list's place at pnLista.Top instead of growing
-            ' the form.
+            ' Shrinks the form by both panel heights so it opens without the two justification panels;
+            ' they later take the list's place at pnLista.Top instead of growing the form.
             Me.Height = Me.Height - pnAvaliacaoOcorrenciaCancelamento.Height - pnAvaliacaoOcorrenciaRep.Height 'Esconde panel de cancelamento/reprocessamento
             dtgPPEDetalhes.SetTrataBD(moTrataBD)
             'Monta a tela a partir dos dados
@@ -216,21 +214,21 @@ Partial Public Class ProvasPraticasEletronicas
         Dim intIndice As Integer
         Dim sMensagem, sTitulo As String
         Dim vResult As DialogResult
-        Dim bResult As Boolean
+        Dim bAguardaAtualizacao As Boolean
         Try
             vntListaPosicoes = New List(Of Integer)
             ' The positions collected here are indexes into ItemED below.
             vntListaPosicoes.AddRange(dtgPPEDetalhes.CheckList(0))
             If vntListaPosicoes.Count > 0 Then
-                bResult = False
+                bAguardaAtualizacao = False
                 ' Scans every checked row; a single row in situation 3 blocks the whole
                 ' cancellation, not just that row.
                 For intIndice = 0 To vntListaPosicoes.Count - 1
                     If dtgPPEDetalhes.ItemED(vntListaPosicoes(intIndice)).tpSitProcess = 3 Then
-                        bResult = True
+                        bAguardaAtualizacao = True
                     End If
                 Next
-                If Not bResult Then
+                If Not bAguardaAtualizacao Then
                     sMensagem = "O Cancelamento não irá desfazer procedimento já realizado no sistema destino (HAB/PRV). Qualquer ajuste deve ser feito manualmente no sistema pelo DETRAN."
                     sTitulo = "GID PRV (PPE)"
                     ' The destination system is not rolled back, so the user must confirm; No
@@ -264,8 +262,8 @@ Partial Public Class ProvasPraticasEletronicas
     'Inserido em 24/06
     Private Sub btReprocessar_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles btReprocessar.Click
         ' Reprocessing needs exactly one checked evaluation, and never one whose tpSitProcess is
-        ' 3. Its justification is only collected here; the service is called later from
-        ' btTextoAvalCanceladaOK_Click.
+        ' 3. This only opens the justification panel, read in btTextoAvalRepOK_Click; the service
+        ' is called later from btTextoAvalCanceladaOK_Click.
         Try
             ''Verifica se foram marcados itens no DataGrid
             Dim mLista As New List(Of Integer)
@@ -274,16 +272,16 @@ Partial Public Class ProvasPraticasEletronicas
             mLista.AddRange(dtgPPEDetalhes.CheckList(0))
             '' Somente se uma avaliação - e - a primeira estiver marcada, permite preenchimento 
             If mLista.Count = 1 Then
-                Dim bReproc As Boolean
-                bReproc = False
+                Dim bAguardaAtualizacao As Boolean
+                bAguardaAtualizacao = False
                 If dtgPPEDetalhes.ItemED(mLista(0)).tpSitProcess = 3 Then ' 3-Ag.Atualização Sistema
-                    bReproc = True
+                    bAguardaAtualizacao = True
 
                 End If
 
-                ' bReproc is True only for status 3, so reaching this branch means the evaluation
+                ' bAguardaAtualizacao is True only for status 3, so reaching this branch means the evaluation
                 ' may be reprocessed, after the user confirms.
-                If bReproc = False Then
+                If bAguardaAtualizacao = False Then
                     Dim mMens As String = "O reprocessamento não irá efetuar ajustes que deixaram Avaliação com Ocorrência. Antes, o DETRAN deve avaliar e corrigir as pendências existentes no GID HAB ou Provas."
                     Dim mCaption As String = "GID PRV (PPE)"
                     Dim mDialogResult As DialogResult
@@ -508,7 +506,7 @@ Partial Public Class ProvasPraticasEletronicas
     ''' Fills the detail fields from the selected row. Each optional value is shown only when its
     ''' Specified flag or non-Nothing check allows; otherwise the field is cleared.
     ''' </summary>
-    Private Sub dtgProvasPraticasDetalhes_SelectionChanged(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.SelectionChangedEventArgs) Handles dtgPPEDetalhes.SelectionChanged
+    Private Sub dtgPPEDetalhes_SelectionChanged(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.SelectionChangedEventArgs) Handles dtgPPEDetalhes.SelectionChanged
         Try
             Dim moED As AvaliacaoSoapWs.avaliacaoED
 
@@ -609,13 +607,13 @@ Partial Public Class ProvasPraticasEletronicas
 
             'Provas
             If Not moED.txtPlacaAg Is Nothing Then
-                txtProvaPlacaAgendada.Text = moED.txtPlacaAg.ToString
+                txtProvaPlacaAgendada.Text = moED.txtPlacaAg
             Else
                 txtProvaPlacaAgendada.Text = ""
             End If
 
             If Not moED.txtPlacaProva Is Nothing Then
-                txtProvaPlacaProva.Text = moED.txtPlacaProva.ToString
+                txtProvaPlacaProva.Text = moED.txtPlacaProva
             Else
                 txtProvaPlacaProva.Text = ""
             End If
@@ -635,19 +633,19 @@ Partial Public Class ProvasPraticasEletronicas
             End If
 
             If Not moED.txtCronometro Is Nothing Then
-                txtProvaCronometro.Text = moED.txtCronometro.ToString
+                txtProvaCronometro.Text = moED.txtCronometro
             Else
                 txtProvaCronometro.Text = ""
             End If
 
             If Not moED.txtCronometroBaliza Is Nothing Then
-                txtProvaCronBaliza.Text = moED.txtCronometroBaliza.ToString
+                txtProvaCronBaliza.Text = moED.txtCronometroBaliza
             Else
                 txtProvaCronBaliza.Text = ""
             End If
 
             If Not moED.txtCronometroPercurso Is Nothing Then
-                txtProvaCronPercurso.Text = moED.txtCronometroPercurso.ToString
+                txtProvaCronPercurso.Text = moED.txtCronometroPercurso
             Else
                 txtProvaCronPercurso.Text = ""
             End If
@@ -676,7 +674,7 @@ Partial Public Class ProvasPraticasEletronicas
     ''' Computes the display text of derived grid columns. It mirrors the rules in SelectionChanged
     ''' and must stay in sync with them.
     ''' </summary>
-    Private Sub dtgProvasPraticasDetalhes_CellAddValue(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.CellAddValueEventArgs) Handles dtgPPEDetalhes.CellAddValue
+    Private Sub dtgPPEDetalhes_CellAddValue(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.CellAddValueEventArgs) Handles dtgPPEDetalhes.CellAddValue
         Try
             Dim moED As AvaliacaoSoapWs.avaliacaoED
 
@@ -694,12 +692,11 @@ Partial Public Class ProvasPraticasEletronicas
                     End If
 
                 Case "SituacaoAvaliacao"
-                    Dim moED2 As AvaliacaoSoapWs.avaliacaoED
-                    moED2 = e.ObjetoED
-                    If moED2.sitAvaliacao = 2 Then
-                        If moED2.indResultado = 1 Then
+                    moED = e.ObjetoED
+                    If moED.sitAvaliacao = 2 Then
+                        If moED.indResultado = 1 Then
                             e.ValorCelula = "Aprovado"
-                        ElseIf moED2.indResultado = 2 Then
+                        ElseIf moED.indResultado = 2 Then
                             e.ValorCelula = "Reprovado"
                         Else
                             e.ValorCelula = "Sem Resultado"

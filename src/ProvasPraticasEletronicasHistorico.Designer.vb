@@ -35,7 +35,7 @@ Partial Class ProvasPraticasEletronicasHistorico
         Me.dtgHistorico.BarraCriteriosAtiva = false
         Me.dtgHistorico.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.dtgHistorico.BarraCriteriosInfoMsg = ""
-        Me.dtgHistorico.BarraCriteriosSSTab = CType(Nothing,System.Windows.Forms.TabControl)
+        Me.dtgHistorico.BarraCriteriosSSTab = Nothing
         Me.dtgHistorico.BotaoDetalhesAlturaBotao = 23
         Me.dtgHistorico.BotaoDetalhesGerarBotao = true
         Me.dtgHistorico.BotaoDetalhesTitulo = "Detalhes..."
@@ -80,7 +80,7 @@ Partial Class ProvasPraticasEletronicasHistorico
         Me.dtgHistorico.BotoesAlinharAoTopoDoGrid = true
         Me.dtgHistorico.BotoesFecharAjuda = true
         Me.dtgHistorico.BotoesLaterais = true
-        Me.dtgHistorico.BotoesMovimentoItens = CType(PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Nenhum,PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento)
+        Me.dtgHistorico.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Nenhum
         Me.dtgHistorico.CabecalhoMultiLinha = false
         Me.dtgHistorico.CancelaImpressao = false
         Me.dtgHistorico.CheckBoxes = false
@@ -96,7 +96,7 @@ Partial Class ProvasPraticasEletronicasHistorico
         DataEvento.MontaCelulaPorEvento = false
         DataEvento.Mostrar_Codigo_Dominio = false
         DataEvento.Name = "DataEvento"
-        DataEvento.Nivel = CType(0,Short)
+        DataEvento.Nivel = 0
         DataEvento.Ordenavel = true
         DataEvento.ReadOnly = true
         DataEvento.Somatorio = false
@@ -116,7 +116,7 @@ Partial Class ProvasPraticasEletronicasHistorico
         Evento.MontaCelulaPorEvento = false
         Evento.Mostrar_Codigo_Dominio = true
         Evento.Name = "Evento"
-        Evento.Nivel = CType(0,Short)
+        Evento.Nivel = 0
         Evento.Ordenavel = true
         Evento.ReadOnly = true
         Evento.Somatorio = false
@@ -136,7 +136,7 @@ Partial Class ProvasPraticasEletronicasHistorico
         Historico.MontaCelulaPorEvento = false
         Historico.Mostrar_Codigo_Dominio = false
         Historico.Name = "Historico"
-        Historico.Nivel = CType(0,Short)
+        Historico.Nivel = 0
         Historico.Ordenavel = true
         Historico.ReadOnly = true
         Historico.Somatorio = false
