@@ -33,8 +33,8 @@ Public Class FrmEquiptoPPE : Inherits PRInfraStr.Util.Forms.SCA.FrmEquipto
                     txtURL.ReadOnly = False
                 End If
 
-                Dim lPRAPRV As ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient
-                lPRAPRV = PRInfraStr.Servidor.FunServ.CreateObjWebService(GetType(ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient), "provas")
+                Dim oEquipamentoRN As ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient
+                oEquipamentoRN = PRInfraStr.Servidor.FunServ.CreateObjWebService(GetType(ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient), "provas")
 
                 mEquiptoED = New ALTAFEN.EquipamentoSoapWs.equipamentoED()
                 mEquiptoED.nroIntEquipto = moEquip.nroIntEquip
@@ -42,7 +42,7 @@ Public Class FrmEquiptoPPE : Inherits PRInfraStr.Util.Forms.SCA.FrmEquipto
                 ' field is omitted from the request.
                 mEquiptoED.nroIntEquiptoSpecified = True
                 ' The reply replaces the request object and may be Nothing.
-                mEquiptoED = lPRAPRV.consulta(mEquiptoED)
+                mEquiptoED = oEquipamentoRN.consulta(mEquiptoED)
 
                 If Not mEquiptoED Is Nothing Then
 
@@ -77,22 +77,22 @@ Public Class FrmEquiptoPPE : Inherits PRInfraStr.Util.Forms.SCA.FrmEquipto
     End Function
 
     Protected Overrides Function Inclui() As Boolean
-        Dim lPRAPRV As ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient
+        Dim oEquipamentoRN As ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient
 
         Try
-            lPRAPRV = PRInfraStr.Servidor.FunServ.CreateObjWebService(GetType(ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient), "provas")
+            oEquipamentoRN = PRInfraStr.Servidor.FunServ.CreateObjWebService(GetType(ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient), "provas")
 
             mEquiptoED = New ALTAFEN.EquipamentoSoapWs.equipamentoED()
 
             mEquiptoED.nroIntEquipto = moEquip.nroIntEquip
             mEquiptoED.nroIntEquiptoSpecified = True
             mEquiptoED.urlFilmagem = txtURL.Text
-            Call populaPrvEquipeEd()
-            lPRAPRV.cadastra(mEquiptoED)
+            Call populaPrvEquiptoEd()
+            oEquipamentoRN.cadastra(mEquiptoED)
             Return True
 
         Catch ex As System.Exception
-            ' On failure the screen stays in Altera mode with mEquiptoED already built, so a later
+            ' On failure the screen switches to Altera mode with mEquiptoED already built, so a later
             ' Altera call resends that same record through cadastra.
             moTipoTela = TipoTela.Altera
             Throw New System.Exception(ex.Message, ex)
@@ -102,7 +102,7 @@ Public Class FrmEquiptoPPE : Inherits PRInfraStr.Util.Forms.SCA.FrmEquipto
     ''' <summary>
     ''' Requires mEquiptoED to be set; copies the shared equipment fields from moEquip.
     ''' </summary>
-    Private Sub populaPrvEquipeEd()
+    Private Sub populaPrvEquiptoEd()
         mEquiptoED.cfc = moEquip.cliente
         mEquiptoED.descricao = moEquip.descricao
         mEquiptoED.imei = moEquip.imei
@@ -111,7 +111,7 @@ Public Class FrmEquiptoPPE : Inherits PRInfraStr.Util.Forms.SCA.FrmEquipto
         mEquiptoED.tipoEquipSpecified = True
     End Sub
     Protected Overrides Function Altera() As Boolean
-        Dim lPRAPRV As ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient
+        Dim oEquipamentoRN As ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient
 
         Try
 
@@ -120,12 +120,12 @@ Public Class FrmEquiptoPPE : Inherits PRInfraStr.Util.Forms.SCA.FrmEquipto
             If mEquiptoED Is Nothing Then
                 Return Me.Inclui()
             Else
-                lPRAPRV = PRInfraStr.Servidor.FunServ.CreateObjWebService(GetType(ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient), "provas")
+                oEquipamentoRN = PRInfraStr.Servidor.FunServ.CreateObjWebService(GetType(ALTAFEN.EquipamentoSoapWs.EquipamentoSoapClient), "provas")
 
                 mEquiptoED.urlFilmagem = txtURL.Text
-                Call populaPrvEquipeEd()
+                Call populaPrvEquiptoEd()
 
-                lPRAPRV.cadastra(mEquiptoED)
+                oEquipamentoRN.cadastra(mEquiptoED)
                 Return True
 
             End If

@@ -233,7 +233,7 @@ Public Class FrmFalta
 
     End Function
 
-    Private Sub PrMask1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNroIntFalta.TextChanged
+    Private Sub txtNroIntFalta_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNroIntFalta.TextChanged
 
     End Sub
 End Class

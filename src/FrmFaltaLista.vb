@@ -60,10 +60,9 @@ Public Class FrmFaltaLista
                 dtgFaltas.ListClear()
             End If
 
-            Dim oED As New FaltaSoapWs.faltaED
             ' An empty faltaED is passed as the filter, and the whole list comes back at once.
             ' That is why the "Mais" footer button is disabled in every branch below.
-            Dim arrEDs() As FaltaSoapWs.faltaED = mFaltaRN.lista(oED)
+            Dim arrEDs() As FaltaSoapWs.faltaED = mFaltaRN.lista(New FaltaSoapWs.faltaED)
             If Not arrEDs Is Nothing Then
                 If arrEDs.Length > 0 Then
                     dtgFaltas.AddElemento(arrEDs)
@@ -132,13 +131,13 @@ Public Class FrmFaltaLista
             dtgFaltas.getItemMenu("mnuPRLObjNovo").Enabled = True
 
             If bTemLinhaSelecionada = True Then
-                Dim FaltaED_J As FaltaSoapWs.faltaED = dtgFaltas.ItemEDSelecionado
+                Dim oFaltaED As FaltaSoapWs.faltaED = dtgFaltas.ItemEDSelecionado
 
                 dtgFaltas.getItemMenu("mnuPRLObjDetalhes").Enabled = bTemLinhaSelecionada
                 ' Edit and delete are enabled only when tpSituacao is 0, shown as "Ativo" in the
                 ' Situação column. Inactive (9) faults can only be viewed.
-                dtgFaltas.getItemMenu("mnuPRLObjEditar").Enabled = bTemLinhaSelecionada And FaltaED_J.tpSituacao = 0
-                dtgFaltas.getItemMenu("mnuPRLObjExcluir").Enabled = bTemLinhaSelecionada And FaltaED_J.tpSituacao = 0
+                dtgFaltas.getItemMenu("mnuPRLObjEditar").Enabled = bTemLinhaSelecionada And oFaltaED.tpSituacao = 0
+                dtgFaltas.getItemMenu("mnuPRLObjExcluir").Enabled = bTemLinhaSelecionada And oFaltaED.tpSituacao = 0
             Else
                 dtgFaltas.getItemMenu("mnuPRLObjDetalhes").Enabled = False
                 dtgFaltas.getItemMenu("mnuPRLObjEditar").Enabled = False
@@ -170,8 +169,8 @@ Public Class FrmFaltaLista
                     Dim FaltaED As FaltaSoapWs.faltaED = dtgFaltas.ItemEDSelecionado
                     Dim FrmFalta As New FrmFalta(TipoTela.Alteracao, FaltaED.nroIntFalta)
                     If FrmFalta.CarregaForm = Windows.Forms.DialogResult.OK Then
-                        ' The edit dialog does not return the changed object, so the row is
-                        ' re-read by its key.
+                        ' The row is re-read from the service by its key, so it shows what was
+                        ' saved.
                         FaltaED = mFaltaRN.consultaSimples(FaltaED)
                         dtgFaltas.AtualizaLinha(dtgFaltas.LinhaSelecionada, FaltaED)
                         dtgFaltas.SelecionarLinha(dtgFaltas.LinhaSelecionada)

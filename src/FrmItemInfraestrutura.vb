@@ -164,7 +164,7 @@ Public Class FrmItemInfraestrutura
                 If mTipoTela = TipoTela.Inclusao Then
                     ' The record returned by inclui is what ItemInfraEstruturaED exposes after OK.
                     mItemED = mItemInfraestruturaRN.inclui(vItemEd)
-                ElseIf (mTipoTela = Global.ALTAFEN.TipoTela.Alteracao) Then
+                ElseIf mTipoTela = TipoTela.Alteracao Then
                     ' The item number comes from the record loaded in CarregaForm. mItemED then
                     ' takes the values sent, because the return of altera is not used.
                     vItemEd.nroIntItem = mItemED.nroIntItem

@@ -83,7 +83,7 @@ Partial Class FrmItemInfraestruturaLista
         Me.dtgLista.BotoesAlinharAoTopoDoGrid = True
         Me.dtgLista.BotoesFecharAjuda = True
         Me.dtgLista.BotoesLaterais = True
-        Me.dtgLista.BotoesMovimentoItens = CType(0, PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento)
+        Me.dtgLista.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Nenhum
         Me.dtgLista.CabecalhoMultiLinha = False
         Me.dtgLista.CancelaImpressao = False
         Me.dtgLista.CheckBoxes = False
@@ -215,7 +215,7 @@ Partial Class FrmItemInfraestruturaLista
         Me.dtgLista.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dtgLista.GridLines = False
         Me.dtgLista.InfoStatus = ""
-        Me.dtgLista.LaguraBotoesLaterais = CType(75, PRInfraStr.Controls.Listas.enLarguraBotoesLaterais)
+        Me.dtgLista.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.Larg75
         Me.dtgLista.LinhaColunaBaseZERO = True
         Me.dtgLista.ListaDragImage = Nothing
         Me.dtgLista.Location = New System.Drawing.Point(0, 0)
@@ -225,7 +225,7 @@ Partial Class FrmItemInfraestruturaLista
         Me.dtgLista.Name = "dtgLista"
         Me.dtgLista.NaoSelecionar = False
         Me.dtgLista.NiveisTreeView = ""
-        Me.dtgLista.OrientacaoImpressao = CType(0, PRInfraStr.Util.Relatorios.OrientacaoImpressao)
+        Me.dtgLista.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
         Me.dtgLista.PermitirExclusaoLinhasPeloUsuario = False
         Me.dtgLista.PermitirInclusaoLinhasPeloUsuario = False
         Me.dtgLista.PermitirOrdenacaoPorColuna = True

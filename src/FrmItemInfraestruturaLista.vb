@@ -94,17 +94,17 @@ Public Class FrmItemInfraestruturaLista
 #Region "Métodos do Menu"
 
     Private Sub dtgLista_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgLista.HabilitaItensMenuLista
-        Dim bValor As Boolean
+        Dim bTemLinhaSelecionada As Boolean
 
         Try
 
-            bValor = Not dtgLista.ItemEDSelecionado Is Nothing
+            bTemLinhaSelecionada = Not dtgLista.ItemEDSelecionado Is Nothing
 
 
             ' New needs no selected row, so it is enabled whatever the selection.
             Me.dtgLista.getItemMenu("mnuPRLObjNovo").Enabled = True
 
-            If bValor Then
+            If bTemLinhaSelecionada Then
 
                 Dim ItemInfraEstruturaED As ItemInfraestruturaSoapWs.itemInfraestruturaED
 
@@ -112,11 +112,11 @@ Public Class FrmItemInfraestruturaLista
                 ItemInfraEstruturaED = CType(dtgLista.ItemEDSelecionado, ItemInfraestruturaSoapWs.itemInfraestruturaED)
 
 
-                Me.dtgLista.getItemMenu("mnuPRLObjDetalhes").Enabled = bValor
+                Me.dtgLista.getItemMenu("mnuPRLObjDetalhes").Enabled = bTemLinhaSelecionada
                 ' Edit and delete are offered only for active items (tpSituacao 0, shown as
                 ' Ativo); inactive items can only be viewed.
-                Me.dtgLista.getItemMenu("mnuPRLObjEditar").Enabled = bValor And ItemInfraEstruturaED.tpSituacao = 0
-                Me.dtgLista.getItemMenu("mnuPRLObjExcluir").Enabled = bValor And ItemInfraEstruturaED.tpSituacao = 0
+                Me.dtgLista.getItemMenu("mnuPRLObjEditar").Enabled = bTemLinhaSelecionada And ItemInfraEstruturaED.tpSituacao = 0
+                Me.dtgLista.getItemMenu("mnuPRLObjExcluir").Enabled = bTemLinhaSelecionada And ItemInfraEstruturaED.tpSituacao = 0
             Else
                 Me.dtgLista.getItemMenu("mnuPRLObjDetalhes").Enabled = False
                 Me.dtgLista.getItemMenu("mnuPRLObjEditar").Enabled = False
@@ -154,8 +154,7 @@ Public Class FrmItemInfraestruturaLista
                     Dim frmItemInfrae As New FrmItemInfraestrutura(TipoTela.Alteracao, ItemInfraEstruturaED.nroIntItem)
 
                     If frmItemInfrae.CarregaForm() = System.Windows.Forms.DialogResult.OK Then
-                        ' The edit form only reports OK, so the row is reloaded from the service
-                        ' to show the saved values.
+                        ' The row is reloaded from the service to show the saved values.
                         ItemInfraEstruturaED = Me.mItemInfraestruturaRN.consultaSimples(ItemInfraEstruturaED)
                         Me.dtgLista.AtualizaLinha(dtgLista.LinhaSelecionada, ItemInfraEstruturaED)
                         Me.dtgLista.SelecionarLinha(dtgLista.LinhaSelecionada)
@@ -189,7 +188,6 @@ Public Class FrmItemInfraestruturaLista
 
     Private Sub Localizar(ByVal bMais As Boolean)
         Dim oItensInfraestruturaED() As ALTAFEN.ItemInfraestruturaSoapWs.itemInfraestruturaED
-        Dim oItemInfraestruturaED As ALTAFEN.ItemInfraestruturaSoapWs.itemInfraestruturaED
 
         Try
             ' A normal search starts from an empty grid, while "Mais" keeps the rows already
@@ -198,11 +196,9 @@ Public Class FrmItemInfraestruturaLista
                 dtgLista.ListClear()
             End If
 
-            oItemInfraestruturaED = New ALTAFEN.ItemInfraestruturaSoapWs.itemInfraestruturaED
-
             ' An empty filter object is sent, so the service is asked for items without any
             ' criteria.
-            oItensInfraestruturaED = mItemInfraestruturaRN.lista(oItemInfraestruturaED)
+            oItensInfraestruturaED = mItemInfraestruturaRN.lista(New ALTAFEN.ItemInfraestruturaSoapWs.itemInfraestruturaED)
 
             If Not oItensInfraestruturaED Is Nothing Then
                 If oItensInfraestruturaED.Length > 0 Then

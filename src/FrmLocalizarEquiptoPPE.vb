@@ -1,5 +1,4 @@
 Imports PRInfraStr.Servidor.Webservices.ScaEquiptoWS
-Imports System.ServiceModel
 Imports PRInfraStr.Util.Forms
 Public Class FrmLocalizarEquiptoPPE
     Inherits SCA.FrmLocalizarEquipto

@@ -83,7 +83,7 @@ Partial Class FrmNormaLista
         Me.dtgLista.BotoesAlinharAoTopoDoGrid = True
         Me.dtgLista.BotoesFecharAjuda = True
         Me.dtgLista.BotoesLaterais = True
-        Me.dtgLista.BotoesMovimentoItens = CType(0, PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento)
+        Me.dtgLista.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Nenhum
         Me.dtgLista.CabecalhoMultiLinha = False
         Me.dtgLista.CancelaImpressao = False
         Me.dtgLista.CheckBoxes = False

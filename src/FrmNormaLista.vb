@@ -27,7 +27,7 @@ Partial Public Class FrmNormaLista
                 dtgLista.ColunaRemove(dtgLista.Colunas.IndexOf("nroIntNorma"))
             End If
             
-            'PERMISSОES DO USUARIO LOGADO
+            'PERMISSÕES DO USUARIO LOGADO
             With dtgLista
                 ' The letters I, C, A and E tie the Novo, Detalhes, Editar and Excluir items to
                 ' their PRV-NORMA transactions.
@@ -66,10 +66,9 @@ Partial Public Class FrmNormaLista
                 dtgLista.ListClear()
             End If
 
-            Dim objED As New NormaSoapWs.normaED
             ' An empty normaED is passed as the filter, and the Mais button is disabled in every
             ' branch, so one call loads the whole list.
-            vNormaED = mNormaRN.lista(objED)
+            vNormaED = mNormaRN.lista(New NormaSoapWs.normaED)
             If Not vNormaED Is Nothing Then
                 If vNormaED.Length > 0 Then
                     dtgLista.AddElemento(vNormaED)
@@ -93,16 +92,15 @@ Partial Public Class FrmNormaLista
                 ' Only the txtNorma column has MontaCelulaPorEvento set in the designer, so it is
                 ' the only column handled in this event.
                 Case "txtNorma"
-                    Dim vOBJ As NormaSoapWs.normaED
-                    vOBJ = e.ObjetoED
+                    Dim oNormaED As NormaSoapWs.normaED = e.ObjetoED
 
                     ' A text longer than 50 characters is cut to its first 50 and gets "...", so
                     ' an 80-character text shows as 53 characters. A null txtNorma throws here and
                     ' is reported through TrataErro.
-                    If vOBJ.txtNorma.Length > 50 Then
-                        e.ValorCelula = vOBJ.txtNorma.Substring(0, 50) & "..."
+                    If oNormaED.txtNorma.Length > 50 Then
+                        e.ValorCelula = oNormaED.txtNorma.Substring(0, 50) & "..."
                     Else
-                        e.ValorCelula = vOBJ.txtNorma
+                        e.ValorCelula = oNormaED.txtNorma
                     End If
             End Select
         Catch ex As Exception
