@@ -7,11 +7,6 @@ Imports System.Xml.Serialization
 
 Namespace AvaliacaoSoapWs
     
-    ''' <summary>
-    ''' Namespace and ConfigurationName must match the server's service namespace and the contract
-    ''' named in the client endpoint configuration. If the namespace differs, the server does not
-    ''' recognise the message elements; if the name differs, no endpoint is found.
-    ''' </summary>
     <System.ServiceModel.ServiceContractAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/", ConfigurationName:="AvaliacaoSoapWs.AvaliacaoSoap"),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Interface AvaliacaoSoap
@@ -19,8 +14,8 @@ Namespace AvaliacaoSoapWs
         ''' <summary>
         ''' Action "" sends an empty SOAP action, so the server routes by body element, and
         ''' ReplyAction "*" accepts a reply with any action. XmlSerializerFormat makes XmlSerializer
-        ''' read and write the message classes. The known types let appIncED, appKgidED and appED
-        ''' appear where a member is declared as another type.
+        ''' read and write the message classes. The known types are the three abstract bases; their
+        ''' XmlInclude lists bring in the record types derived from them.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute,  _
@@ -40,8 +35,7 @@ Namespace AvaliacaoSoapWs
         Function quantidadeOcorrencias(ByVal request As ALTAFEN.AvaliacaoSoapWs.quantidadeOcorrencias) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> ALTAFEN.AvaliacaoSoapWs.quantidadeOcorrenciasResponse
         
         ''' <summary>
-        ''' Every operation lists the same three known types. An operation without one of them
-        ''' cannot carry that type.
+        ''' Every operation lists the same three known types.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute,  _

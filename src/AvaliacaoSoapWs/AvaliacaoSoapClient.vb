@@ -10,7 +10,8 @@ Namespace AvaliacaoSoapWs
     ''' <summary>
     ''' Client for the AvaliacaoSoap contract, built like NormaSoapClient: a hidden interface member
     ''' per operation that passes the request wrapper to the channel and, for each operation the
-    ''' forms call, a public method that builds the wrapper and returns the response's "return" part.
+    ''' forms call, a public method that builds the wrapper and, where the response has one,
+    ''' returns its "return" part.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _

@@ -489,10 +489,6 @@ Namespace FaltaSoapWs
             End Set
         End Property
         
-        ''' <summary>
-        ''' txtObs is the last element of the sequence. A new field added after it must take Order
-        ''' 11.
-        ''' </summary>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=10)>  _
         Public Property txtObs() As String
             Get
@@ -505,8 +501,7 @@ Namespace FaltaSoapWs
         End Property
         
         ''' <summary>
-        ''' The setters call RaisePropertyChanged, which this class does not declare, so it comes from
-        ''' appED. These members take Order 11 to 16, after txtObs, in declaration order; keep the
+        ''' These members take Order 11 to 16, after txtObs, in declaration order; keep the
         ''' declaration order when editing.
         ''' </summary>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=11)>  _

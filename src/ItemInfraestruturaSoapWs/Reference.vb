@@ -11,9 +11,7 @@ Namespace ItemInfraestruturaSoapWs
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlIncludeAttribute(GetType(ALTAFEN.ItemInfraestruturaSoapWs.itemInfraestruturaED)),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/"),  _
-     System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1012:AbstractTypesShouldNotHaveConstructors"),  _
-     System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Usage", "CA2214:DoNotCallOverridableMethodsInConstructors")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ppe.soap.prv.teltalix.com/")>  _
     Public MustInherit Class appED
         Implements System.ComponentModel.INotifyPropertyChanged
         

@@ -55,7 +55,7 @@ Namespace NormaSoapWs
         
         ''' <summary>
         ''' Hidden from the editor list so callers use the unwrapped overload below. Its name
-        ''' differs from the interface member, so it is reached only through a NormaSoap reference.
+        ''' differs from the interface member, so the wrappers below reach it through a NormaSoap cast.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Public Function NormaSoapWs_NormaSoap_conta(ByVal request As ALTAFEN.NormaSoapWs.conta) As ALTAFEN.NormaSoapWs.contaResponse Implements ALTAFEN.NormaSoapWs.NormaSoap.conta
@@ -68,8 +68,8 @@ Namespace NormaSoapWs
         Public Function conta(ByVal normaED As ALTAFEN.NormaSoapWs.normaED) As Long
             Dim inValue As ALTAFEN.NormaSoapWs.conta = New ALTAFEN.NormaSoapWs.conta()
             inValue.normaED = normaED
-            ' The cast reaches the explicit implementation above, which is the only path to the
-            ' channel. The same pattern is used in every wrapper below.
+            ' The cast reaches the implementation above, whose name differs from conta. The same
+            ' pattern is used in every wrapper below.
             Dim retVal As ALTAFEN.NormaSoapWs.contaResponse = CType(Me,ALTAFEN.NormaSoapWs.NormaSoap).conta(inValue)
             Return retVal.[return]
         End Function
