@@ -5,7 +5,7 @@ Namespace PRInfraStr.Controls.Listas
     Public Enum enLarguraBotoesLaterais
         Normal
         Padrao
-        Larg75
+        Larg75 = 75
         _75 = Larg75
     End Enum
 

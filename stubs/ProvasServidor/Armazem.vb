@@ -7,7 +7,6 @@
 ' each by its Order), so whatever order a record was built in, it goes out in the order the
 ' client's XmlSerializer expects, and only with the fields that have a value.
 
-Imports System.IO
 Imports System.Xml.Linq
 
 ''' <summary>One kind of record (normaED, faltaED...): its wire fields, its key and its records.</summary>

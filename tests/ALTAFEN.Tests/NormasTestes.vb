@@ -1,5 +1,3 @@
-Imports PRInfraStr.Controls.Gerais
-
 Public Class NormasTestes
     Inherits Tela
 

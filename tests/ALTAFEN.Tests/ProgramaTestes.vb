@@ -9,8 +9,7 @@ Public Class ProgramaTestes
                 app.GetType().GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(app, Nothing)
                 Dim principal As Form = app.GetType().GetProperty("MainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(app)
                 principal.Show()
-                Dim menu As MenuStrip = principal.MainMenuStrip
-                Assert.Equal({"Normas", "Faltas", "Itens de Infraestrutura", "Equipamentos", "Provas Práticas Eletrônicas"}, menu.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToArray())
+                Assert.Equal({"Normas", "Faltas", "Itens de Infraestrutura", "Equipamentos", "Provas Práticas Eletrônicas"}, principal.MainMenuStrip.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToArray())
             End Sub)
     End Sub
 End Class

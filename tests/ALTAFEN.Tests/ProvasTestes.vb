@@ -6,7 +6,7 @@ Public Class ProvasTestes
         QuandoTitulo("Provas Práticas Eletrônicas",
             Sub(f)
                 f.Controls.OfType(Of TextBox).First().Text = inscricao
-                CType(f.AcceptButton, Button).PerformClick()
+                f.AcceptButton.PerformClick()
             End Sub)
     End Sub
 

@@ -140,10 +140,10 @@ Public MustInherit Class Tela
             End Sub))
     End Sub
 
-    ' Applies the next step to the form it waits for; a message box that no step waits for is
-    ' closed and kept in Inesperadas, so that the test fails with its text.
     Private Shared Atual As Tela
 
+    ' Applies the next step to the form it waits for; a message box that no step waits for is
+    ' closed and kept in Inesperadas, so that the test fails with its text.
     Private Sub Tique(ByVal sender As Object, ByVal e As EventArgs)
         If Atual IsNot Me Then Return
         For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
