@@ -4,8 +4,6 @@ Option Explicit On
 Imports System
 Imports System.ComponentModel
 Imports System.Diagnostics
-Imports System.Web.Services
-Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 Namespace AvaliacaoSoapWs
