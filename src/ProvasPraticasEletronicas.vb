@@ -103,8 +103,8 @@ Partial Public Class ProvasPraticasEletronicas
 
             mPPERN = CreateObjWebService(GetType(ALTAFEN.AvaliacaoSoapWs.AvaliacaoSoapClient), "provas")
             mPPEDetalhesED = PPEDetalhesED
-            ' Shrinks the form by both panel heights so it opens without the two justification panels;
-            ' they later take the list's place at pnLista.Top instead of growing the form.
+            ' Shrinks the form by both panel heights so it opens without the two justification
+            ' panels; they later take the list's place at pnLista.Top instead of growing the form.
             Me.Height = Me.Height - pnAvaliacaoOcorrenciaCancelamento.Height - pnAvaliacaoOcorrenciaRep.Height 'Esconde panel de cancelamento/reprocessamento
             dtgPPEDetalhes.SetTrataBD(moTrataBD)
             'Monta a tela a partir dos dados
@@ -279,8 +279,8 @@ Partial Public Class ProvasPraticasEletronicas
 
                 End If
 
-                ' bAguardaAtualizacao is True only for status 3, so reaching this branch means the evaluation
-                ' may be reprocessed, after the user confirms.
+                ' bAguardaAtualizacao is True only for status 3, so reaching this branch means the
+                ' evaluation may be reprocessed, after the user confirms.
                 If bAguardaAtualizacao = False Then
                     Dim mMens As String = "O reprocessamento não irá efetuar ajustes que deixaram Avaliação com Ocorrência. Antes, o DETRAN deve avaliar e corrigir as pendências existentes no GID HAB ou Provas."
                     Dim mCaption As String = "GID PRV (PPE)"
